@@ -1,0 +1,48 @@
+Public Class Form1
+
+
+    Private Sub ProductBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Validate()
+        ' Commits the pending edit in the bound controls to the row, or Update misses the last
+        ' change.
+        Me.ProductBindingSource.EndEdit()
+        Me.ProductTableAdapter.Update(Me.AdventureWorksDataSet.Product)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Lookup tables load before products so the subcategory combo can match each product's ID.
+        Me.ProductCategoryTableAdapter.Fill(Me.AdventureWorksDataSet.ProductCategory)
+        Me.ProductSubcategoryTableAdapter.Fill(Me.AdventureWorksDataSet.ProductSubcategory)
+        Me.ProductTableAdapter.Fill(Me.AdventureWorksDataSet.Product)
+
+        TextBox1.Text = GetCurrentBindingPosition()
+
+        UpdateSubCatPositionText()
+
+    End Sub
+
+    Private Function GetCurrentBindingPosition() As Integer
+        ' Position is zero-based and -1 when empty, so the first record shows 1 and no records
+        ' shows 0.
+        Return Me.ProductBindingSource.Position + 1
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ProductBindingSource.MovePrevious()
+        TextBox1.Text = GetCurrentBindingPosition()
+        UpdateSubCatPositionText()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ProductBindingSource.MoveNext()
+        TextBox1.Text = GetCurrentBindingPosition()
+        UpdateSubCatPositionText()
+    End Sub
+
+    Private Sub UpdateSubCatPositionText()
+
+        Label2.Text = ProductSubcategoryBindingSource.Position
+
+    End Sub
+End Class

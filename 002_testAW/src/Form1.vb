@@ -1,7 +1,7 @@
 Public Class Form1
 
 
-    Private Sub ProductBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProductBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductBindingNavigatorSaveItem.Click
         Me.Validate()
         ' Commits the pending edit in the bound controls to the row, or Update misses the last
         ' change.

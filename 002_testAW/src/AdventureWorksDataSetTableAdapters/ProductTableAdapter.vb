@@ -469,7 +469,7 @@ Namespace AdventureWorksDataSetTableAdapters
                 "eightUnitMeasureCode, Weight, DaysToManufacture, ProductLine, Class, Style, Prod"& _ 
                 "uctSubcategoryID, ProductModelID, SellStartDate, SellEndDate, DiscontinuedDate, "& _ 
                 "rowguid, ModifiedDate FROM Production.Product WHERE ProductSubcategoryID > '' an"& _ 
-                "d 1=0"
+                "d 1=1"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -1,0 +1,54 @@
+' The typed dataset's own rules, without the database.
+Public Class AdventureWorksDataSetTests
+
+    Private ReadOnly dataSet As New AdventureWorksDataSet
+
+    Private Function NewProduct(ByVal productID As Integer, ByVal subcategory As AdventureWorksDataSet.ProductSubcategoryRow) As AdventureWorksDataSet.ProductRow
+        Dim product As AdventureWorksDataSet.ProductRow = dataSet.Product.NewProductRow()
+        product.ProductID = productID
+        product.Name = "Product " & productID
+        product.ProductNumber = "PR-" & productID
+        product.MakeFlag = True
+        product.FinishedGoodsFlag = True
+        product.SafetyStockLevel = 100
+        product.ReorderPoint = 75
+        product.StandardCost = 1D
+        product.ListPrice = 2D
+        product.DaysToManufacture = 1
+        product.ProductSubcategoryRow = subcategory
+        product.SellStartDate = New Date(2011, 5, 31)
+        product.rowguid = Guid.NewGuid()
+        product.ModifiedDate = New Date(2014, 2, 8)
+        dataSet.Product.AddProductRow(product)
+        Return product
+    End Function
+
+    <Fact>
+    Public Sub NullColumnsThrowStrongTypingExceptionUntilSetAndCanBeSetNullAgain()
+        Dim product As AdventureWorksDataSet.ProductRow = NewProduct(7, Nothing)
+        Assert.True(product.IsColorNull())
+        Assert.Throws(Of StrongTypingException)(Function() product.Color)
+        product.Color = "Red"
+        Assert.False(product.IsColorNull())
+        Assert.Equal("Red", product.Color)
+        product.SetColorNull()
+        Assert.True(product.IsColorNull())
+        Assert.Same(product, dataSet.Product.FindByProductID(7))
+        Assert.Null(dataSet.Product.FindByProductID(8))
+    End Sub
+
+    <Fact>
+    Public Sub RelationsJoinProductsToSubcategoriesAndSubcategoriesToCategories()
+        Dim bikes As AdventureWorksDataSet.ProductCategoryRow = dataSet.ProductCategory.AddProductCategoryRow("Bikes", Guid.NewGuid(), New Date(2008, 4, 30))
+        Dim roadBikes As AdventureWorksDataSet.ProductSubcategoryRow = dataSet.ProductSubcategory.AddProductSubcategoryRow(bikes, "Road Bikes", Guid.NewGuid(), New Date(2008, 4, 30))
+        Dim road150 As AdventureWorksDataSet.ProductRow = NewProduct(3, roadBikes)
+        Dim road250 As AdventureWorksDataSet.ProductRow = NewProduct(4, roadBikes)
+        NewProduct(5, Nothing)
+
+        Assert.Equal(roadBikes.ProductSubcategoryID, road150.ProductSubcategoryID)
+        Assert.Same(roadBikes, road150.ProductSubcategoryRow)
+        Assert.Equal({road150, road250}, roadBikes.GetProductRows())
+        Assert.Same(bikes, roadBikes.ProductCategoryRow)
+        Assert.Equal({roadBikes}, bikes.GetProductSubcategoryRows())
+    End Sub
+End Class

@@ -2,29 +2,17 @@
 ' SqlClient speaks and hands every statement to MariaDB through MySqlConnector.
 ' Usage: TdsServer [port] [MariaDB connection string]; port 1433 and the testAW account on
 ' 127.0.0.1 by default. The TDS login's catalog becomes the MariaDB database.
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
 
     Sub Main(args As String())
         Dim port As Integer = If(args.Length > 0, CInt(args(0)), 1433)
         Dim mariaDb As String = If(args.Length > 1, args(1), "Server=127.0.0.1;User ID=testAW;Password=testAW")
-        Dim listeners As New List(Of TcpListener) From {New TcpListener(IPAddress.Loopback, port)}
-        If Socket.OSSupportsIPv6 Then listeners.Add(New TcpListener(IPAddress.IPv6Loopback, port))
-        For Each listener In listeners
-            listener.Start()
-            Dim accepting As New Thread(Sub() Accept(listener, mariaDb))
-            accepting.Start()
-        Next
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Start()
         Console.WriteLine("TDS stand-in listening on localhost:" & port)
-    End Sub
-
-    Private Sub Accept(listener As TcpListener, mariaDb As String)
         Do
-            Dim client As TcpClient = listener.AcceptTcpClient()
-            Dim session As New TdsSession(client, mariaDb)
+            Dim session As New TdsSession(listener.AcceptTcpClient(), mariaDb)
             Dim serving As New Thread(AddressOf session.Run) With {.IsBackground = True}
             serving.Start()
         Loop

@@ -1,10 +1,6 @@
 ' Stand-in for SQL Server (stubs/): one client connection. It reads TDS messages (PRELOGIN,
 ' LOGIN7, SQL batches and sp_executesql RPC calls), runs their statements on its own MariaDB
 ' session with sql_mode MSSQL, and writes back result sets, DONE counts and errors as TDS tokens.
-Imports System.IO
-Imports System.Net.Sockets
-Imports System.Text
-Imports MySqlConnector
 
 Public Class TdsSession
 
@@ -112,7 +108,7 @@ Public Class TdsSession
         Dim reply As New MemoryStream()
         Dim w As New BinaryWriter(reply)
         Try
-            _database = New MySqlConnection(_mariaDb & ";Database=" & catalog & ";Pooling=false")
+            _database = New MySqlConnection(New MySqlConnectionStringBuilder(_mariaDb) With {.Database = catalog, .Pooling = False}.ConnectionString)
             _database.Open()
             Using mode As New MySqlCommand("SET sql_mode='MSSQL'", _database)
                 mode.ExecuteNonQuery()
@@ -200,17 +196,14 @@ Public Class TdsSession
                 Select Case type
                     Case &H26
                         Select Case length
-                            Case 1 : Return data(0)
                             Case 2 : Return BitConverter.ToInt16(data, 0)
                             Case 4 : Return BitConverter.ToInt32(data, 0)
                             Case Else : Return BitConverter.ToInt64(data, 0)
                         End Select
                     Case &H68 : Return data(0) <> 0
                     Case &H6E
-                        If length = 4 Then Return BitConverter.ToInt32(data, 0) / 10000D
                         Return ((CLng(BitConverter.ToInt32(data, 0)) << 32) Or BitConverter.ToUInt32(data, 4)) / 10000D
                     Case &H6F
-                        If length = 4 Then Return SqlEpoch.AddDays(BitConverter.ToUInt16(data, 0)).AddMinutes(BitConverter.ToUInt16(data, 2))
                         Return SqlEpoch.AddDays(BitConverter.ToInt32(data, 0)).AddTicks(BitConverter.ToUInt32(data, 4) * 100000L \ 3)
                     Case Else : Return New Guid(data)
                 End Select
@@ -245,19 +238,20 @@ Public Class TdsSession
                     Next
                 End If
                 Using reader As MySqlDataReader = command.ExecuteReader()
-                    Dim counted As Integer = -1
+                    ' MySqlConnector adds the rows of statements without a result set to
+                    ' RecordsAffected (-1 until one ran) as it reaches the next result set or the end.
+                    Dim counted As Integer = -1, more As Boolean = True
                     Do
                         If reader.RecordsAffected <> counted Then
                             WriteDone(w, doneToken, DoneMore Or DoneCount, StatementKind(sql), reader.RecordsAffected - Math.Max(counted, 0))
                             counted = reader.RecordsAffected
                         End If
+                        If Not more Then Exit Do
                         If reader.FieldCount > 0 Then
                             WriteDone(w, doneToken, DoneMore Or DoneCount, SelectCommand, WriteResultSet(w, reader))
                         End If
-                    Loop While reader.NextResult()
-                    If reader.RecordsAffected <> counted Then
-                        WriteDone(w, doneToken, DoneMore Or DoneCount, StatementKind(sql), reader.RecordsAffected - Math.Max(counted, 0))
-                    End If
+                        more = reader.NextResult()
+                    Loop
                 End Using
             End Using
         Catch ex As MySqlException
@@ -315,7 +309,6 @@ Public Class TdsSession
         [Decimal]
         DateTime
         Guid
-        Float
     End Enum
 
     Private Shared Function WriteResultSet(w As BinaryWriter, reader As MySqlDataReader) As Integer
@@ -349,9 +342,6 @@ Public Class TdsSession
                 Case TypeCode.DateTime
                     types(i) = ColumnType.DateTime
                     w.Write(CByte(&H6F)) : w.Write(CByte(8))
-                Case TypeCode.Double, TypeCode.Single
-                    types(i) = ColumnType.Float
-                    w.Write(CByte(&H6D)) : w.Write(CByte(8))
                 Case Else
                     If column.DataType Is GetType(Guid) Then
                         types(i) = ColumnType.Guid
@@ -402,7 +392,6 @@ Public Class TdsSession
                 Dim ticks As Long = CLng(Math.Round((moment - moment.Date).Ticks * 3 / 100000.0))
                 w.Write(CByte(8)) : w.Write((moment.Date - SqlEpoch).Days) : w.Write(CUInt(ticks))
             Case ColumnType.Guid : w.Write(CByte(16)) : w.Write(CType(value, Guid).ToByteArray())
-            Case ColumnType.Float : w.Write(CByte(8)) : w.Write(CDbl(value))
             Case Else
                 Dim text As Byte() = Encoding.Unicode.GetBytes(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
                 w.Write(CShort(text.Length)) : w.Write(text)

@@ -3,29 +3,35 @@ Public Class AdventureWorksDataSetTests
 
     Private ReadOnly dataSet As New AdventureWorksDataSet
 
-    Private Function NewProduct(ByVal productID As Integer, ByVal subcategory As AdventureWorksDataSet.ProductSubcategoryRow) As AdventureWorksDataSet.ProductRow
-        Dim product As AdventureWorksDataSet.ProductRow = dataSet.Product.NewProductRow()
-        product.ProductID = productID
-        product.Name = "Product " & productID
-        product.ProductNumber = "PR-" & productID
+    ' A product with every column that the table requires, not yet added to it.
+    Friend Shared Function NewProduct(ByVal products As AdventureWorksDataSet.ProductDataTable, ByVal name As String, ByVal productNumber As String) As AdventureWorksDataSet.ProductRow
+        Dim product As AdventureWorksDataSet.ProductRow = products.NewProductRow()
+        product.Name = name
+        product.ProductNumber = productNumber
         product.MakeFlag = True
         product.FinishedGoodsFlag = True
         product.SafetyStockLevel = 100
         product.ReorderPoint = 75
-        product.StandardCost = 1D
-        product.ListPrice = 2D
-        product.DaysToManufacture = 1
-        product.ProductSubcategoryRow = subcategory
+        product.StandardCost = 1481.9379D
+        product.ListPrice = 2384.07D
+        product.DaysToManufacture = 4
         product.SellStartDate = New Date(2011, 5, 31)
         product.rowguid = Guid.NewGuid()
-        product.ModifiedDate = New Date(2014, 2, 8)
+        product.ModifiedDate = New Date(2014, 2, 8, 10, 1, 36, 827)
+        Return product
+    End Function
+
+    Private Function AddProduct(ByVal productID As Integer, ByVal subcategory As AdventureWorksDataSet.ProductSubcategoryRow) As AdventureWorksDataSet.ProductRow
+        Dim product As AdventureWorksDataSet.ProductRow = NewProduct(dataSet.Product, "Product " & productID, "PR-" & productID)
+        product.ProductID = productID
+        product.ProductSubcategoryRow = subcategory
         dataSet.Product.AddProductRow(product)
         Return product
     End Function
 
     <Fact>
     Public Sub NullColumnsThrowStrongTypingExceptionUntilSetAndCanBeSetNullAgain()
-        Dim product As AdventureWorksDataSet.ProductRow = NewProduct(7, Nothing)
+        Dim product As AdventureWorksDataSet.ProductRow = AddProduct(7, Nothing)
         Assert.True(product.IsColorNull())
         Assert.Throws(Of StrongTypingException)(Function() product.Color)
         product.Color = "Red"
@@ -41,9 +47,9 @@ Public Class AdventureWorksDataSetTests
     Public Sub RelationsJoinProductsToSubcategoriesAndSubcategoriesToCategories()
         Dim bikes As AdventureWorksDataSet.ProductCategoryRow = dataSet.ProductCategory.AddProductCategoryRow("Bikes", Guid.NewGuid(), New Date(2008, 4, 30))
         Dim roadBikes As AdventureWorksDataSet.ProductSubcategoryRow = dataSet.ProductSubcategory.AddProductSubcategoryRow(bikes, "Road Bikes", Guid.NewGuid(), New Date(2008, 4, 30))
-        Dim road150 As AdventureWorksDataSet.ProductRow = NewProduct(3, roadBikes)
-        Dim road250 As AdventureWorksDataSet.ProductRow = NewProduct(4, roadBikes)
-        NewProduct(5, Nothing)
+        Dim road150 As AdventureWorksDataSet.ProductRow = AddProduct(3, roadBikes)
+        Dim road250 As AdventureWorksDataSet.ProductRow = AddProduct(4, roadBikes)
+        AddProduct(5, Nothing)
 
         Assert.Equal(roadBikes.ProductSubcategoryID, road150.ProductSubcategoryID)
         Assert.Same(roadBikes, road150.ProductSubcategoryRow)

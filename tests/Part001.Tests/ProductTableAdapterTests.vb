@@ -31,20 +31,8 @@ Public Class ProductTableAdapterTests
         products.ProductIDColumn.AutoIncrementSeed = -1
         products.ProductIDColumn.AutoIncrementStep = -1
         adapter.Fill(products)
-        Dim added As AdventureWorksDataSet.ProductRow = products.NewProductRow()
-        added.Name = "Touring-1000 Blue, 46"
-        added.ProductNumber = "BK-T79U-46"
-        added.MakeFlag = True
-        added.FinishedGoodsFlag = True
-        added.SafetyStockLevel = 100
-        added.ReorderPoint = 75
-        added.StandardCost = 1481.9379D
-        added.ListPrice = 2384.07D
-        added.DaysToManufacture = 4
+        Dim added As AdventureWorksDataSet.ProductRow = AdventureWorksDataSetTests.NewProduct(products, "Touring-1000 Blue, 46", "BK-T79U-46")
         added.ProductSubcategoryID = 2
-        added.SellStartDate = SellStart
-        added.rowguid = Guid.NewGuid()
-        added.ModifiedDate = New Date(2014, 2, 8, 10, 1, 36, 827)
         products.AddProductRow(added)
         Assert.Equal(-1, added.ProductID)
         products.FindByProductID(3).Name = "Road-150 Blue, 62"

@@ -297,6 +297,7 @@ Partial Class Form1
         Me.ProductSubcategoryIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductBindingSource, "ProductSubcategoryID", True))
         Me.ProductSubcategoryIDComboBox.DataSource = Me.ProductSubcategoryBindingSource
         Me.ProductSubcategoryIDComboBox.DisplayMember = "Name"
+        Me.ProductSubcategoryIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ProductSubcategoryIDComboBox.FormattingEnabled = True
         Me.ProductSubcategoryIDComboBox.Location = New System.Drawing.Point(191, 137)
         Me.ProductSubcategoryIDComboBox.Name = "ProductSubcategoryIDComboBox"
@@ -327,10 +328,11 @@ Partial Class Form1
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductSubcategoryBindingSource, "ProductCategoryID", True))
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductSubcategoryBindingSource, "ProductCategoryID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProductCategoryBindingSource, "Name", True))
         Me.ComboBox1.DataSource = Me.ProductCategoryBindingSource
         Me.ComboBox1.DisplayMember = "Name"
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(191, 110)
         Me.ComboBox1.Name = "ComboBox1"

@@ -20,7 +20,7 @@ Public Class Form1Tests
 
     ' Types into a box and leaves it, as a user does: Mono's Windows Forms writes a box to its row
     ' when focus leaves it, since its ContainerControl.Validate, which Save calls, does nothing.
-    Private Sub Type(ByVal box As TextBox, ByVal text As String)
+    Private Sub Type(ByVal box As Control, ByVal text As String)
         form.ActiveControl = box
         box.Text = text
         form.ActiveControl = form.TextBox1
@@ -86,6 +86,32 @@ Public Class Form1Tests
         Type(form.NameTextBox, "Stale")
         Assert.Throws(Of DBConcurrencyException)(Sub() form.ProductBindingNavigatorSaveItem.PerformClick())
         Assert.Equal("Mountain-100 Silver, 38", Name(2))
+    End Sub
+
+    ' Text typed into the category and subcategory boxes, which names no entry of their lists,
+    ' neither empties the product's subcategory nor renames the category or subcategory shown.
+    <Fact>
+    Public Sub TextTypedIntoTheListBoxesChangesNeitherTheProductNorItsCategoryAndSubcategory()
+        Type(form.ProductSubcategoryIDComboBox, "Road")
+        Type(form.ComboBox1, "Bikez")
+        form.ProductBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, CInt(Database.Scalar("SELECT ProductSubcategoryID FROM Production.Product WHERE ProductID = @p0", 2)))
+        Assert.Equal("Mountain Bikes", form.AdventureWorksDataSet.ProductSubcategory.FindByProductSubcategoryID(1).Name)
+        Assert.Equal("Bikes", form.AdventureWorksDataSet.ProductCategory.FindByProductCategoryID(1).Name)
+    End Sub
+
+    ' A product's category is its subcategory's: a category picked in the list moves no
+    ' subcategory, so the next product of the same subcategory still shows its own category.
+    <Fact>
+    Public Sub APickedCategoryLeavesTheSubcategoryInItsCategory()
+        form.ActiveControl = form.ComboBox1
+        form.ComboBox1.SelectedValue = 2
+        form.ActiveControl = form.TextBox1
+        form.Button2.PerformClick()
+        form.Button2.PerformClick()
+        form.Button2.PerformClick()
+        Assert.Equal("Mountain-200 Black, 42", form.NameTextBox.Text)
+        Assert.Equal("Bikes", form.ComboBox1.Text)
     End Sub
 
     ' The form has no fields for MakeFlag, SafetyStockLevel and the other required columns.

@@ -29,7 +29,7 @@ Partial Class Form1
         Dim ProductSubcategoryIDLabel As System.Windows.Forms.Label
         Dim ProductModelIDLabel As System.Windows.Forms.Label
         Dim SellStartDateLabel As System.Windows.Forms.Label
-        Dim Label1 As System.Windows.Forms.Label
+        Dim ProductCategoryLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.AdventureWorksDataSet = New testAW.AdventureWorksDataSet
         Me.ProductBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -54,21 +54,21 @@ Partial Class Form1
         Me.ProductSubcategoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ProductModelIDTextBox = New System.Windows.Forms.TextBox
         Me.SellStartDateDateTimePicker = New System.Windows.Forms.DateTimePicker
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.ProductCategoryComboBox = New System.Windows.Forms.ComboBox
         Me.ProductCategoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ProductSubcategoryTableAdapter = New testAW.AdventureWorksDataSetTableAdapters.ProductSubcategoryTableAdapter
         Me.ProductCategoryTableAdapter = New testAW.AdventureWorksDataSetTableAdapters.ProductCategoryTableAdapter
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.Label2 = New System.Windows.Forms.Label
+        Me.PreviousButton = New System.Windows.Forms.Button
+        Me.NextButton = New System.Windows.Forms.Button
+        Me.PositionTextBox = New System.Windows.Forms.TextBox
+        Me.SubcategoryPositionLabel = New System.Windows.Forms.Label
         ProductIDLabel = New System.Windows.Forms.Label
         NameLabel = New System.Windows.Forms.Label
         ProductNumberLabel = New System.Windows.Forms.Label
         ProductSubcategoryIDLabel = New System.Windows.Forms.Label
         ProductModelIDLabel = New System.Windows.Forms.Label
         SellStartDateLabel = New System.Windows.Forms.Label
-        Label1 = New System.Windows.Forms.Label
+        ProductCategoryLabel = New System.Windows.Forms.Label
         CType(Me.AdventureWorksDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProductBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProductBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -132,15 +132,15 @@ Partial Class Form1
         SellStartDateLabel.TabIndex = 37
         SellStartDateLabel.Text = "Sell Start Date:"
         '
-        'Label1
+        'ProductCategoryLabel
         '
-        Label1.AutoSize = True
-        Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Label1.Location = New System.Drawing.Point(47, 113)
-        Label1.Name = "Label1"
-        Label1.Size = New System.Drawing.Size(109, 13)
-        Label1.TabIndex = 47
-        Label1.Text = "Product Category:"
+        ProductCategoryLabel.AutoSize = True
+        ProductCategoryLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        ProductCategoryLabel.Location = New System.Drawing.Point(47, 113)
+        ProductCategoryLabel.Name = "ProductCategoryLabel"
+        ProductCategoryLabel.Size = New System.Drawing.Size(109, 13)
+        ProductCategoryLabel.TabIndex = 47
+        ProductCategoryLabel.Text = "Product Category:"
         '
         'AdventureWorksDataSet
         '
@@ -326,19 +326,19 @@ Partial Class Form1
         Me.SellStartDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
         Me.SellStartDateDateTimePicker.TabIndex = 38
         '
-        'ComboBox1
+        'ProductCategoryComboBox
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductSubcategoryBindingSource, "ProductCategoryID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProductCategoryBindingSource, "Name", True))
-        Me.ComboBox1.DataSource = Me.ProductCategoryBindingSource
-        Me.ComboBox1.DisplayMember = "Name"
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(191, 110)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
-        Me.ComboBox1.TabIndex = 48
-        Me.ComboBox1.ValueMember = "ProductCategoryID"
+        Me.ProductCategoryComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductSubcategoryBindingSource, "ProductCategoryID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
+        Me.ProductCategoryComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProductCategoryBindingSource, "Name", True))
+        Me.ProductCategoryComboBox.DataSource = Me.ProductCategoryBindingSource
+        Me.ProductCategoryComboBox.DisplayMember = "Name"
+        Me.ProductCategoryComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ProductCategoryComboBox.FormattingEnabled = True
+        Me.ProductCategoryComboBox.Location = New System.Drawing.Point(191, 110)
+        Me.ProductCategoryComboBox.Name = "ProductCategoryComboBox"
+        Me.ProductCategoryComboBox.Size = New System.Drawing.Size(200, 21)
+        Me.ProductCategoryComboBox.TabIndex = 48
+        Me.ProductCategoryComboBox.ValueMember = "ProductCategoryID"
         '
         'ProductCategoryBindingSource
         '
@@ -353,52 +353,52 @@ Partial Class Form1
         '
         Me.ProductCategoryTableAdapter.ClearBeforeFill = True
         '
-        'Button1
+        'PreviousButton
         '
-        Me.Button1.Location = New System.Drawing.Point(33, 252)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 49
-        Me.Button1.Text = "<"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.PreviousButton.Location = New System.Drawing.Point(33, 252)
+        Me.PreviousButton.Name = "PreviousButton"
+        Me.PreviousButton.Size = New System.Drawing.Size(75, 23)
+        Me.PreviousButton.TabIndex = 49
+        Me.PreviousButton.Text = "<"
+        Me.PreviousButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'NextButton
         '
-        Me.Button2.Location = New System.Drawing.Point(126, 252)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 50
-        Me.Button2.Text = ">"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.NextButton.Location = New System.Drawing.Point(126, 252)
+        Me.NextButton.Name = "NextButton"
+        Me.NextButton.Size = New System.Drawing.Size(75, 23)
+        Me.NextButton.TabIndex = 50
+        Me.NextButton.Text = ">"
+        Me.NextButton.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'PositionTextBox
         '
-        Me.TextBox1.Location = New System.Drawing.Point(33, 226)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
-        Me.TextBox1.TabIndex = 51
+        Me.PositionTextBox.Location = New System.Drawing.Point(33, 226)
+        Me.PositionTextBox.Name = "PositionTextBox"
+        Me.PositionTextBox.ReadOnly = True
+        Me.PositionTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.PositionTextBox.TabIndex = 51
         '
-        'Label2
+        'SubcategoryPositionLabel
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(294, 226)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(39, 13)
-        Me.Label2.TabIndex = 52
-        Me.Label2.Text = "Label2"
+        Me.SubcategoryPositionLabel.AutoSize = True
+        Me.SubcategoryPositionLabel.Location = New System.Drawing.Point(294, 226)
+        Me.SubcategoryPositionLabel.Name = "SubcategoryPositionLabel"
+        Me.SubcategoryPositionLabel.Size = New System.Drawing.Size(39, 13)
+        Me.SubcategoryPositionLabel.TabIndex = 52
+        Me.SubcategoryPositionLabel.Text = "Label2"
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(535, 384)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Label1)
-        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.SubcategoryPositionLabel)
+        Me.Controls.Add(Me.PositionTextBox)
+        Me.Controls.Add(Me.NextButton)
+        Me.Controls.Add(Me.PreviousButton)
+        Me.Controls.Add(ProductCategoryLabel)
+        Me.Controls.Add(Me.ProductCategoryComboBox)
         Me.Controls.Add(ProductIDLabel)
         Me.Controls.Add(Me.ProductIDTextBox)
         Me.Controls.Add(NameLabel)
@@ -447,14 +447,14 @@ Partial Class Form1
     Friend WithEvents ProductSubcategoryIDComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents ProductModelIDTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SellStartDateDateTimePicker As System.Windows.Forms.DateTimePicker
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ProductCategoryComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents ProductSubcategoryBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ProductSubcategoryTableAdapter As testAW.AdventureWorksDataSetTableAdapters.ProductSubcategoryTableAdapter
     Friend WithEvents ProductCategoryBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ProductCategoryTableAdapter As testAW.AdventureWorksDataSetTableAdapters.ProductCategoryTableAdapter
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PreviousButton As System.Windows.Forms.Button
+    Friend WithEvents NextButton As System.Windows.Forms.Button
+    Friend WithEvents PositionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SubcategoryPositionLabel As System.Windows.Forms.Label
 
 End Class

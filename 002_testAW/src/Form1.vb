@@ -16,7 +16,7 @@ Public Class Form1
         Me.ProductSubcategoryTableAdapter.Fill(Me.AdventureWorksDataSet.ProductSubcategory)
         Me.ProductTableAdapter.Fill(Me.AdventureWorksDataSet.Product)
 
-        TextBox1.Text = GetCurrentBindingPosition()
+        PositionTextBox.Text = GetCurrentBindingPosition()
 
         UpdateSubCatPositionText()
 
@@ -28,21 +28,21 @@ Public Class Form1
         Return Me.ProductBindingSource.Position + 1
     End Function
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub PreviousButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
         ProductBindingSource.MovePrevious()
-        TextBox1.Text = GetCurrentBindingPosition()
+        PositionTextBox.Text = GetCurrentBindingPosition()
         UpdateSubCatPositionText()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub NextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         ProductBindingSource.MoveNext()
-        TextBox1.Text = GetCurrentBindingPosition()
+        PositionTextBox.Text = GetCurrentBindingPosition()
         UpdateSubCatPositionText()
     End Sub
 
     Private Sub UpdateSubCatPositionText()
 
-        Label2.Text = ProductSubcategoryBindingSource.Position
+        SubcategoryPositionLabel.Text = ProductSubcategoryBindingSource.Position
 
     End Sub
 End Class

@@ -23,7 +23,7 @@ Public Class Form1Tests
     Private Sub Type(ByVal box As Control, ByVal text As String)
         form.ActiveControl = box
         box.Text = text
-        form.ActiveControl = form.TextBox1
+        form.ActiveControl = form.PositionTextBox
     End Sub
 
     <Fact>
@@ -31,35 +31,35 @@ Public Class Form1Tests
         Assert.Equal("2", form.ProductIDTextBox.Text)
         Assert.Equal("Mountain-100 Silver, 38", form.NameTextBox.Text)
         Assert.Equal("BK-M82S-38", form.ProductNumberTextBox.Text)
-        Assert.Equal("1", form.TextBox1.Text)
+        Assert.Equal("1", form.PositionTextBox.Text)
         Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
         Assert.Equal("Mountain Bikes", form.ProductSubcategoryIDComboBox.Text)
-        Assert.Equal("Bikes", form.ComboBox1.Text)
+        Assert.Equal("Bikes", form.ProductCategoryComboBox.Text)
     End Sub
 
     <Fact>
     Public Sub NextAndPreviousButtonsMoveThroughTheProductsAndStopAtTheEnds()
-        form.Button2.PerformClick()
-        Assert.Equal("2", form.TextBox1.Text)
+        form.NextButton.PerformClick()
+        Assert.Equal("2", form.PositionTextBox.Text)
         Assert.Equal("Road-150 Red, 62", form.NameTextBox.Text)
-        Assert.Equal("1", form.Label2.Text)
-        form.Button2.PerformClick()
+        Assert.Equal("1", form.SubcategoryPositionLabel.Text)
+        form.NextButton.PerformClick()
         Assert.Equal("HL Road Handlebars", form.NameTextBox.Text)
-        Assert.Equal("2", form.Label2.Text)
-        Assert.Equal("Components", form.ComboBox1.Text)
-        form.Button2.PerformClick()
-        form.Button2.PerformClick()
-        Assert.Equal("4", form.TextBox1.Text)
+        Assert.Equal("2", form.SubcategoryPositionLabel.Text)
+        Assert.Equal("Components", form.ProductCategoryComboBox.Text)
+        form.NextButton.PerformClick()
+        form.NextButton.PerformClick()
+        Assert.Equal("4", form.PositionTextBox.Text)
         Assert.Equal("Mountain-200 Black, 42", form.NameTextBox.Text)
-        Assert.Equal("0", form.Label2.Text)
+        Assert.Equal("0", form.SubcategoryPositionLabel.Text)
 
-        form.Button1.PerformClick()
-        Assert.Equal("3", form.TextBox1.Text)
+        form.PreviousButton.PerformClick()
+        Assert.Equal("3", form.PositionTextBox.Text)
         Assert.Equal("HL Road Handlebars", form.NameTextBox.Text)
-        form.Button1.PerformClick()
-        form.Button1.PerformClick()
-        form.Button1.PerformClick()
-        Assert.Equal("1", form.TextBox1.Text)
+        form.PreviousButton.PerformClick()
+        form.PreviousButton.PerformClick()
+        form.PreviousButton.PerformClick()
+        Assert.Equal("1", form.PositionTextBox.Text)
         Assert.Equal("Mountain-100 Silver, 38", form.NameTextBox.Text)
     End Sub
 
@@ -72,7 +72,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SaveRemovesAProductDeletedWithTheNavigator()
-        form.Button2.PerformClick()
+        form.NextButton.PerformClick()
         form.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal("of 3", form.BindingNavigatorCountItem.Text)
         form.ProductBindingNavigatorSaveItem.PerformClick()
@@ -93,7 +93,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub TextTypedIntoTheListBoxesChangesNeitherTheProductNorItsCategoryAndSubcategory()
         Type(form.ProductSubcategoryIDComboBox, "Road")
-        Type(form.ComboBox1, "Bikez")
+        Type(form.ProductCategoryComboBox, "Bikez")
         form.ProductBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1, CInt(Database.Scalar("SELECT ProductSubcategoryID FROM Production.Product WHERE ProductID = @p0", 2)))
         Assert.Equal("Mountain Bikes", form.AdventureWorksDataSet.ProductSubcategory.FindByProductSubcategoryID(1).Name)
@@ -104,14 +104,14 @@ Public Class Form1Tests
     ' subcategory, so the next product of the same subcategory still shows its own category.
     <Fact>
     Public Sub APickedCategoryLeavesTheSubcategoryInItsCategory()
-        form.ActiveControl = form.ComboBox1
-        form.ComboBox1.SelectedValue = 2
-        form.ActiveControl = form.TextBox1
-        form.Button2.PerformClick()
-        form.Button2.PerformClick()
-        form.Button2.PerformClick()
+        form.ActiveControl = form.ProductCategoryComboBox
+        form.ProductCategoryComboBox.SelectedValue = 2
+        form.ActiveControl = form.PositionTextBox
+        form.NextButton.PerformClick()
+        form.NextButton.PerformClick()
+        form.NextButton.PerformClick()
         Assert.Equal("Mountain-200 Black, 42", form.NameTextBox.Text)
-        Assert.Equal("Bikes", form.ComboBox1.Text)
+        Assert.Equal("Bikes", form.ProductCategoryComboBox.Text)
     End Sub
 
     ' The form has no fields for MakeFlag, SafetyStockLevel and the other required columns.

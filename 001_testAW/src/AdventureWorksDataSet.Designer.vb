@@ -605,8 +605,7 @@ Public Class AdventureWorksDataSet
                     ByVal rowguid As System.Guid,  _
                     ByVal ModifiedDate As Date) As ProductRow
             Dim rowProductRow As ProductRow = CType(Me.NewRow,ProductRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Name, ProductNumber, MakeFlag, FinishedGoodsFlag, Color, SafetyStockLevel, ReorderPoint, StandardCost, ListPrice, Size, SizeUnitMeasureCode, WeightUnitMeasureCode, Weight, DaysToManufacture, ProductLine, _Class, Style, parentProductSubcategoryRowByFK_Product_ProductSubcategory_ProductSubcategoryID(0), ProductModelID, SellStartDate, SellEndDate, DiscontinuedDate, rowguid, ModifiedDate}
-            rowProductRow.ItemArray = columnValuesArray
+            rowProductRow.ItemArray = New Object() {Nothing, Name, ProductNumber, MakeFlag, FinishedGoodsFlag, Color, SafetyStockLevel, ReorderPoint, StandardCost, ListPrice, Size, SizeUnitMeasureCode, WeightUnitMeasureCode, Weight, DaysToManufacture, ProductLine, _Class, Style, parentProductSubcategoryRowByFK_Product_ProductSubcategory_ProductSubcategoryID(0), ProductModelID, SellStartDate, SellEndDate, DiscontinuedDate, rowguid, ModifiedDate}
             Me.Rows.Add(rowProductRow)
             Return rowProductRow
         End Function
@@ -935,8 +934,7 @@ Public Class AdventureWorksDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddProductCategoryRow(ByVal Name As String, ByVal rowguid As System.Guid, ByVal ModifiedDate As Date) As ProductCategoryRow
             Dim rowProductCategoryRow As ProductCategoryRow = CType(Me.NewRow,ProductCategoryRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Name, rowguid, ModifiedDate}
-            rowProductCategoryRow.ItemArray = columnValuesArray
+            rowProductCategoryRow.ItemArray = New Object() {Nothing, Name, rowguid, ModifiedDate}
             Me.Rows.Add(rowProductCategoryRow)
             Return rowProductCategoryRow
         End Function
@@ -1192,8 +1190,7 @@ Public Class AdventureWorksDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddProductSubcategoryRow(ByVal parentProductCategoryRowByFK_ProductSubcategory_ProductCategory_ProductCategoryID As ProductCategoryRow, ByVal Name As String, ByVal rowguid As System.Guid, ByVal ModifiedDate As Date) As ProductSubcategoryRow
             Dim rowProductSubcategoryRow As ProductSubcategoryRow = CType(Me.NewRow,ProductSubcategoryRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, parentProductCategoryRowByFK_ProductSubcategory_ProductCategory_ProductCategoryID(0), Name, rowguid, ModifiedDate}
-            rowProductSubcategoryRow.ItemArray = columnValuesArray
+            rowProductSubcategoryRow.ItemArray = New Object() {Nothing, parentProductCategoryRowByFK_ProductSubcategory_ProductCategory_ProductCategoryID(0), Name, rowguid, ModifiedDate}
             Me.Rows.Add(rowProductSubcategoryRow)
             Return rowProductSubcategoryRow
         End Function
